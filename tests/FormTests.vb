@@ -77,7 +77,6 @@ Public Class FormTests
         Assert.False(main.wb1.Visible)
         Assert.Equal("http://a-zfonts.com/games/flash_pacman/pac_man.swf", main.sf1.Movie)
 
-        games.lstaction.SelectedIndex = -1
         games.lstaction.SelectedItem = "Doodle Devil"
         games.lstaction.SelectedIndex = -1
         Assert.Equal("", main.lblinfo.Text)
