@@ -1,7 +1,8 @@
 Public Class Form1
     Dim sturl As String
     ''' <summary>
-    ''' Holds the browser's URL as last read by the progress handler.
+    ''' Holds the browser's URL as last read by the progress handler, lower-cased and without its
+    ''' trailing slash.
     ''' </summary>
     Dim stnav As String
 
@@ -181,12 +182,13 @@ Public Class Form1
 
     ''' <summary>
     ''' Runs repeatedly while a page loads, so the caption follows the page, including links
-    ''' followed inside the browser. Only an exact, case-sensitive match on the whole URL text
-    ''' changes the caption. Any other address leaves the previous caption in place.
+    ''' followed inside the browser. Only a match on the whole URL text, in any case and with or
+    ''' without its trailing slash, changes the caption. Any other address leaves the previous
+    ''' caption in place.
     ''' </summary>
     Private Sub wb1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles wb1.ProgressChanged
 
-        stnav = wb1.Url.ToString
+        stnav = wb1.Url.ToString.TrimEnd("/"c).ToLowerInvariant
 
         If stnav = "http://www.maker-online.example" Or stnav = "www.maker-online.example" Then
             lblinfo.Text = "IxraLix® Online"
