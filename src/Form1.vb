@@ -14,10 +14,7 @@ Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handles imgabout.Click and opens frmabout.
-    ''' </summary>
-    Private Sub imggames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgabout.Click
+    Private Sub imgabout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgabout.Click
         frmabout.Show()
     End Sub
 
